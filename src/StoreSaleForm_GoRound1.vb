@@ -1,0 +1,9 @@
+Public Class StoreSaleForm_GoRound1
+
+    Private Sub StoreSaleForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Grid shows only sales rows related to the selected store.
+        Me.SalesTableAdapter.Fill(Me.PubsDataSet.sales)
+        Me.StoresTableAdapter.Fill(Me.PubsDataSet.stores)
+
+    End Sub
+End Class
