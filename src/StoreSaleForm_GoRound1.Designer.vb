@@ -180,8 +180,9 @@ Partial Class StoreSaleForm_GoRound1
         '
         'SalesBindingSource
         '
-        Me.SalesBindingSource.DataMember = "FK__sales__stor_id__0AD2A005"
+        ' DataSource first: Mono drops a DataMember that is set before it.
         Me.SalesBindingSource.DataSource = Me.StoresBindingSource
+        Me.SalesBindingSource.DataMember = "FK__sales__stor_id__0AD2A005"
         '
         'SalesTableAdapter
         '
@@ -189,9 +190,10 @@ Partial Class StoreSaleForm_GoRound1
         '
         'SalesDataGridView
         '
+        ' No new-row line: under it Mono's grid fails when a store without sales empties the list.
+        Me.SalesDataGridView.AllowUserToAddRows = False
         Me.SalesDataGridView.AutoGenerateColumns = False
         Me.SalesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
-        Me.SalesDataGridView.DataSource = Me.SalesBindingSource
         Me.SalesDataGridView.Location = New System.Drawing.Point(12, 169)
         Me.SalesDataGridView.Name = "SalesDataGridView"
         Me.SalesDataGridView.Size = New System.Drawing.Size(663, 275)

@@ -4,6 +4,8 @@ Public Class StoreSaleForm_GoRound1
         ' Grid shows only sales rows related to the selected store.
         Me.SalesTableAdapter.Fill(Me.PubsDataSet.sales)
         Me.StoresTableAdapter.Fill(Me.PubsDataSet.stores)
+        ' Bound once the stores are in: Mono's grid maps its columns to the list it gets first.
+        Me.SalesDataGridView.DataSource = Me.SalesBindingSource
 
     End Sub
 End Class
