@@ -273,6 +273,8 @@ Partial Class EmployeeForm_GoRound3
         '
         'Job_idToolStripTextBox
         '
+        ' Mono sizes a tool strip text box to its text, so an empty one would not show.
+        Me.Job_idToolStripTextBox.Control.MinimumSize = New System.Drawing.Size(100, 0)
         Me.Job_idToolStripTextBox.Name = "Job_idToolStripTextBox"
         Me.Job_idToolStripTextBox.Size = New System.Drawing.Size(100, 23)
         '
