@@ -1,0 +1,61 @@
+Public Class EmployeeFormTests
+
+    Private Shared Function JobIdsInGrid(ByVal form As EmployeeForm_GoRound3) As Short()
+        Return form.EmployeeDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CShort(row.Cells(4).Value)).ToArray()
+    End Function
+
+    ' Clicks FillByJobID and returns the text of the message box it shows, closing it; Nothing if none shows.
+    Private Shared Function MessageOnFillByJobID(ByVal form As EmployeeForm_GoRound3) As String
+        Dim shown As String = Nothing
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.GetType().Name = "MessageBoxForm")
+                    If box IsNot Nothing Then
+                        timer.Stop()
+                        shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                        box.Close()
+                    End If
+                End Sub
+            timer.Start()
+            form.FillByJobIDToolStripButton.PerformClick()
+        End Using
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub AfterLoadTheGridListsEveryEmployee()
+        Using form As New EmployeeForm_GoRound3
+            form.Show()
+            Assert.Equal(New Short() {5, 5, 5, 7, 7, 11, 13}, JobIdsInGrid(form).OrderBy(Function(id) id))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FillByJobIDReplacesTheRowsWithThatJobsEmployees()
+        Using form As New EmployeeForm_GoRound3
+            form.Show()
+            form.Job_idToolStripTextBox.Text = "5"
+            Assert.Null(MessageOnFillByJobID(form))
+            Assert.Equal(New Short() {5, 5, 5}, JobIdsInGrid(form))
+            form.Job_idToolStripTextBox.Text = "7"
+            Assert.Null(MessageOnFillByJobID(form))
+            Assert.Equal(New Short() {7, 7}, JobIdsInGrid(form))
+            form.Job_idToolStripTextBox.Text = "99"
+            Assert.Null(MessageOnFillByJobID(form))
+            Assert.Empty(JobIdsInGrid(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextThatIsNoJobIdShowsTheConversionErrorAndKeepsTheRows()
+        Using form As New EmployeeForm_GoRound3
+            form.Show()
+            For Each typed As String In {"", "abc"}
+                form.Job_idToolStripTextBox.Text = typed
+                Assert.Equal(String.Format("Conversion from string ""{0}"" to type 'Short' is not valid.", typed), MessageOnFillByJobID(form))
+                Assert.Equal(7, JobIdsInGrid(form).Length)
+            Next
+        End Using
+    End Sub
+End Class

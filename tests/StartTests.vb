@@ -1,0 +1,32 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+
+    ' The program's own start, given the command line that a user would type.
+    Private Class StartedWith
+        Inherits Global.Chapter4TheirWay.My.MyApplication
+
+        Public Function MainFormFor(ByVal arguments As String()) As Form
+            Me.InternalCommandLine = New ObjectModel.ReadOnlyCollection(Of String)(arguments)
+            Me.OnCreateMainForm()
+            Return Me.MainForm
+        End Function
+    End Class
+
+    <Theory>
+    <InlineData("StoreSaleForm_GoRound1", GetType(StoreSaleForm_GoRound1))>
+    <InlineData("SalesForm_GoRound2", GetType(SalesForm_GoRound2))>
+    <InlineData("EmployeeForm_GoRound3", GetType(EmployeeForm_GoRound3))>
+    Public Sub TheStartOpensTheFormNamedByItsArgument(ByVal argument As String, ByVal expected As Type)
+        Using opened As Form = New StartedWith().MainFormFor({argument})
+            Assert.IsType(expected, opened)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithNoArgumentTheStartOpensEmployees()
+        Using opened As Form = New StartedWith().MainFormFor({})
+            Assert.IsType(Of EmployeeForm_GoRound3)(opened)
+        End Using
+    End Sub
+End Class
