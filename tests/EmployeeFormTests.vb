@@ -35,6 +35,7 @@ Public Class EmployeeFormTests
     Public Sub FillByJobIDReplacesTheRowsWithThatJobsEmployees()
         Using form As New EmployeeForm_GoRound3
             form.Show()
+            Assert.Equal(100, form.Job_idToolStripTextBox.Width)
             form.Job_idToolStripTextBox.Text = "5"
             Assert.Null(MessageOnFillByJobID(form))
             Assert.Equal(New Short() {5, 5, 5}, JobIdsInGrid(form))
