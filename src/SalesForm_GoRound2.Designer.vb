@@ -307,7 +307,7 @@ Partial Class SalesForm_GoRound2
         'Title_idComboBox
         '
         Me.Title_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.SalesBindingSource, "title_id", True))
-        Me.Title_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TitlesBindingSource, "title", True))
+        Me.Title_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TitlesBindingSource, "title", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.Title_idComboBox.DataSource = Me.TitlesBindingSource
         Me.Title_idComboBox.DisplayMember = "title"
         Me.Title_idComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple

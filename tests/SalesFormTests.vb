@@ -22,6 +22,17 @@ Public Class SalesFormTests
     End Sub
 
     <Fact>
+    Public Sub TextTypedInTheTitleBoxRenamesNoTitle()
+        Using form As New SalesForm_GoRound2
+            form.Show()
+            form.Title_idComboBox.Focus()
+            form.Title_idComboBox.Text = "Not a title"
+            form.QtyTextBox.Focus()
+            Assert.Equal({"Cooking with the Tides", "Gardens of Stone", "Practical Clockwork"}, form.PubsDataSet.titles.Cast(Of pubsDataSet.titlesRow)().Select(Function(row) row.title))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EnterInThePositionBoxMovesToThatSale()
         Using form As New SalesForm_GoRound2
             form.Show()
