@@ -6,21 +6,7 @@ Public Class EmployeeFormTests
 
     ' Clicks FillByJobID and returns the text of the message box it shows, closing it; Nothing if none shows.
     Private Shared Function MessageOnFillByJobID(ByVal form As EmployeeForm_GoRound3) As String
-        Dim shown As String = Nothing
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick,
-                Sub()
-                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.GetType().Name = "MessageBoxForm")
-                    If box IsNot Nothing Then
-                        timer.Stop()
-                        shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                        box.Close()
-                    End If
-                End Sub
-            timer.Start()
-            form.FillByJobIDToolStripButton.PerformClick()
-        End Using
-        Return shown
+        Return MessageShownBy(AddressOf form.FillByJobIDToolStripButton.PerformClick)
     End Function
 
     <Fact>
