@@ -1470,8 +1470,7 @@ Namespace pubsDataSetTableAdapters
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
     End Class
     
@@ -1520,8 +1519,7 @@ Namespace pubsDataSetTableAdapters
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
     End Class
     
@@ -1570,8 +1568,7 @@ Namespace pubsDataSetTableAdapters
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
     End Class
     

@@ -132,20 +132,18 @@ Namespace pubsDataSet_employeeTableAdapters
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
         Public Overloads Overridable Function FillByJobID(ByVal dataTable As pubsDataSet_employee.employeeDataTable, ByVal job_id As Short) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(job_id,Short)
+            Me.Adapter.SelectCommand.Parameters(0).Value = job_id
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
     End Class
 End Namespace
